@@ -7,6 +7,101 @@ Partial Public Class ARData
     Partial Public Class WEdataDataTable
         Inherits Global.System.Data.TypedTableBase(Of WEdataRow)
         
+        Private columnkwAcOutput As Global.System.Data.DataColumn
+        
+        Private columnentryDateTime As Global.System.Data.DataColumn
+        
+        Private columnintervalKwhRegistry As Global.System.Data.DataColumn
+        
+        Private columnsysEff As Global.System.Data.DataColumn
+        
+        Private columnavgTempInF As Global.System.Data.DataColumn
+        
+        Private columnemptyElement As Global.System.Data.DataColumn
+        
+        Private columnintervalData_Id As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "WEdata"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property intervalData_IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnintervalData_Id
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event WEdataRowChanging As WEdataRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event WEdataRowChanged As WEdataRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event WEdataRowDeleting As WEdataRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event WEdataRowDeleted As WEdataRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnkwAcOutput = MyBase.Columns("kwAcOutput")
+            Me.columnentryDateTime = MyBase.Columns("entryDateTime")
+            Me.columnintervalKwhRegistry = MyBase.Columns("intervalKwhRegistry")
+            Me.columnsysEff = MyBase.Columns("sysEff")
+            Me.columnavgTempInF = MyBase.Columns("avgTempInF")
+            Me.columnemptyElement = MyBase.Columns("emptyElement")
+            Me.columnintervalData_Id = MyBase.Columns("intervalData_Id")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnkwAcOutput = New Global.System.Data.DataColumn("kwAcOutput", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnkwAcOutput)
+            Me.columnentryDateTime = New Global.System.Data.DataColumn("entryDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnentryDateTime)
+            Me.columnintervalKwhRegistry = New Global.System.Data.DataColumn("intervalKwhRegistry", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnintervalKwhRegistry)
+            Me.columnsysEff = New Global.System.Data.DataColumn("sysEff", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsysEff)
+            Me.columnavgTempInF = New Global.System.Data.DataColumn("avgTempInF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnavgTempInF)
+            Me.columnemptyElement = New Global.System.Data.DataColumn("emptyElement", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnemptyElement)
+            Me.columnintervalData_Id = New Global.System.Data.DataColumn("intervalData_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Hidden)
+            MyBase.Columns.Add(Me.columnintervalData_Id)
+            Me.columnkwAcOutput.AllowDBNull = false
+            Me.columnentryDateTime.AllowDBNull = false
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function NewWEdataRow() As WEdataRow
