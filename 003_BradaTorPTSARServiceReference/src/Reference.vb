@@ -3,11 +3,15 @@ Option Explicit On
 
 
 
+' Mono's WCF writes a MessageHeader with the DataContract serializer and ignores XmlSerializerFormat
+' there. The DataContract and DataMember attributes make cAuthentication go out as UserName and
+' Password elements instead of its private fields userNameField and passwordField.
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2116.0"),  _
  System.SerializableAttribute(),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://meterupload.example/")>  _
+<System.Runtime.Serialization.DataContractAttribute([Namespace]:="https://meterupload.example/")>  _
 Public Class cAuthentication
     Inherits Object
     Implements System.ComponentModel.INotifyPropertyChanged
@@ -27,6 +31,7 @@ Public Class cAuthentication
     ''' service would reject the reverse order.
     ''' </summary>
     <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    <System.Runtime.Serialization.DataMemberAttribute(Order:=0)>  _
     Public Property UserName() As String
         Get
             Return Me.userNameField
@@ -38,6 +43,7 @@ Public Class cAuthentication
     End Property
     
     <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    <System.Runtime.Serialization.DataMemberAttribute(Order:=1)>  _
     Public Property Password() As String
         Get
             Return Me.passwordField
