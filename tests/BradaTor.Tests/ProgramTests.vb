@@ -5,8 +5,8 @@ Public Class ProgramTests
         Using form As frmMain = ShownForm()
             Assert.Equal("MIROLIX AR Upload", form.Text)
             Assert.Equal({"Upload", "Settings", "About"}, form.tabFuntions.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToArray())
-            Assert.NotEmpty(form.txtProgramVersion.Text)
-            Assert.Equal(Application.ProductVersion, form.txtProgramVersion.Text)
+            Dim version As String = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyInformationalVersionAttribute)(GetType(frmMain).Assembly).InformationalVersion
+            Assert.Equal(version, form.txtProgramVersion.Text)
             Assert.NotNull(form.picGalravioLogo.Image)
             Assert.Contains("warranty", form.rtbDisclaimer.Text)
             Assert.NotNull(form.Icon)
