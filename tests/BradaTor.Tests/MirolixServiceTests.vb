@@ -54,21 +54,34 @@ Public Class MirolixServiceTests
     End Sub
 
     <Fact>
-    Public Sub LibraryPostsTestPostsAndReadsBack()
-        Dim second As String = "<mirolixSystem><sysType>PV</sysType><sysID>LB-1</sysID><MonthlyData><PVmonthlyData><kwhRegistry>9.5</kwhRegistry><regDateTime>2026-11-15T00:00:00</regDateTime></PVmonthlyData></MonthlyData></mirolixSystem>"
+    Public Sub LibraryTestPostsAndPostsOnlyWithTheRightPassword()
         Using library = Client()
-            Assert.Contains("would store 1", library.testpostdata(Credentials(MirolixPassword), OneReading("LB-1", "7.25", "2026-10-15T00:00:00")))
-            Assert.StartsWith("Stored 2", library.postdata(Credentials(MirolixPassword), OneReading("LB-1", "7.25", "2026-10-15T00:00:00").Replace("</ARData>", second & "</ARData>")))
-            Assert.Equal("2026-11-15T00:00:00", library.GetLastMeterDate(Credentials(MirolixPassword), "LB-1"))
-            Assert.Equal(7.25, library.GetMeterValue(Credentials(MirolixPassword), "LB-1", 2026, 10, 15))
-        End Using
-        ' A day with no reading is a fault, as is a wrong password; a faulted client is not reused.
-        Using library = Client()
-            Assert.Throws(Of ServiceModel.FaultException)(Function() library.GetMeterValue(Credentials(MirolixPassword), "LB-1", 2026, 10, 16))
+            Assert.Equal("Test OK, nothing stored: would store 1 reading(s) for system(s) LB-1.", library.testpostdata(Credentials(MirolixPassword), OneReading("LB-1", "7.25", "2026-10-15T00:00:00")))
+            Assert.Equal("Stored 1 reading(s) for system(s) LB-1.", library.postdata(Credentials(MirolixPassword), OneReading("LB-1", "7.25", "2026-10-15T00:00:00")))
         End Using
         Using library = Client()
             Dim refused = Assert.Throws(Of ServiceModel.FaultException)(Function() library.postdata(Credentials("wrong"), OneReading("LB-2", "1", "2026-10-15T00:00:00")))
             Assert.StartsWith("Authentication failed", refused.Message)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LibraryGetLastMeterDateGivesTheLatestReading()
+        Using library = Client()
+            library.postdata(Credentials(MirolixPassword), OneReading("LD-1", "9.5", "2026-11-15T00:00:00"))
+            library.postdata(Credentials(MirolixPassword), OneReading("LD-1", "7.25", "2026-10-15T00:00:00"))
+            Assert.Equal("2026-11-15T00:00:00", library.GetLastMeterDate(Credentials(MirolixPassword), "LD-1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LibraryGetMeterValueGivesThatDaysReadingOnly()
+        Using library = Client()
+            library.postdata(Credentials(MirolixPassword), OneReading("MV-1", "7.25", "2026-10-15T00:00:00"))
+            Assert.Equal(7.25, library.GetMeterValue(Credentials(MirolixPassword), "MV-1", 2026, 10, 15))
+        End Using
+        Using library = Client()
+            Assert.Throws(Of ServiceModel.FaultException)(Function() library.GetMeterValue(Credentials(MirolixPassword), "MV-1", 2026, 10, 16))
         End Using
     End Sub
 End Class
