@@ -30,6 +30,7 @@ Public Class ProgramTests
             Assert.Equal(file, form.txtUploadFilePath.Text)
             Assert.Equal(IO.File.ReadAllText(file), form.txtXML.Text)
         End Using
+        IO.Directory.Delete(folder, True)
     End Sub
 
     <Fact>
