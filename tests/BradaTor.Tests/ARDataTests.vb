@@ -14,7 +14,7 @@ Public Class ARDataTests
             filled = CType(GetType(frmMain).GetMethod("FilledDataset", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {source}), ARData)
         End Using
 
-        Dim ns As XNamespace = "https://ar.reporting-service.example/MIROLIX-AR"
+        Dim ns As XNamespace = ARDataNamespace
         Dim systems As XElement() = XElement.Parse(filled.GetXml()).Elements(ns + "mirolixSystem").ToArray()
         Assert.Equal(2, systems.Length)
         For i As Integer = 0 To 1

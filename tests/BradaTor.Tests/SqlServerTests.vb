@@ -19,7 +19,7 @@ Public Class SqlServerTests
             seed.ExecuteNonQuery()
         End Using
         Dim xml As String = CreateXml("SELECT SystemID, SystemType, kwhRegistry, regDateTime FROM readings ORDER BY SystemID")
-        Dim ns As XNamespace = "https://ar.reporting-service.example/MIROLIX-AR"
+        Dim ns As XNamespace = ARDataNamespace
         Dim systems As XElement() = XElement.Parse(xml).Elements(ns + "mirolixSystem").ToArray()
         Assert.Equal({"PV-1001", "PV-1002"}, systems.Select(Function(s) s.Element(ns + "sysID").Value).ToArray())
         Assert.Equal({"1523.75", "987.5"}, systems.Select(Function(s) s.Element(ns + "MonthlyData").Element(ns + "PVmonthlyData").Element(ns + "kwhRegistry").Value).ToArray())

@@ -6,11 +6,12 @@ Friend Module StandIns
     Friend Const MirolixUser As String = "tester"
     Friend Const MirolixPassword As String = "test-pass"
     Friend Const MirolixUrl As String = "http://localhost:18731/"
+    Friend Const ARDataNamespace As String = "https://ar.reporting-service.example/MIROLIX-AR"
     Friend Const SqlConnection As String = "Data Source=localhost,18733;Initial Catalog=readings;User ID=tester;Password=test-pass;Encrypt=false"
 
     ' The ARData XML of one reading for the system sysID.
     Friend Function OneReading(sysID As String, kwh As String, regDateTime As String) As String
-        Return "<ARData xmlns=""https://ar.reporting-service.example/MIROLIX-AR""><mirolixSystem><sysType>PV</sysType><sysID>" & sysID &
+        Return "<ARData xmlns=""" & ARDataNamespace & """><mirolixSystem><sysType>PV</sysType><sysID>" & sysID &
             "</sysID><MonthlyData><PVmonthlyData><kwhRegistry>" & kwh & "</kwhRegistry><regDateTime>" & regDateTime &
             "</regDateTime></PVmonthlyData></MonthlyData></mirolixSystem></ARData>"
     End Function
