@@ -133,12 +133,13 @@ Public Class frmMain
     ''' always gets a string.
     ''' </summary>
     Public Function LoadDataFromSQl() As String
-        Dim TmpSQLConnection As New SqlConnection(txtConnection.Text)
+        Dim TmpSQLConnection As SqlConnection = Nothing
         Dim TmpSQLCommand As New SqlCommand
         Dim TmpSQLDataAdapter As SqlDataAdapter
         Dim TmpSQLDataTable As DataTable
         Dim TmpSQLstatement As String
         Try
+            TmpSQLConnection = New SqlConnection(txtConnection.Text)
             TmpSQLstatement = txtSQL.Text
             TmpSQLCommand.CommandText = TmpSQLstatement
             TmpSQLCommand.Connection = TmpSQLConnection
@@ -153,7 +154,7 @@ Public Class frmMain
             Return ex.Message & vbNewLine & ex.StackTrace
         Finally
             ' Ensure the database is properly closed
-            If TmpSQLConnection.State <> ConnectionState.Closed Then
+            If TmpSQLConnection IsNot Nothing AndAlso TmpSQLConnection.State <> ConnectionState.Closed Then
                 TmpSQLConnection.Close()
             End If
         End Try
@@ -162,13 +163,14 @@ Public Class frmMain
 
         ' This uses the same connection text and statement boxes as the SQL path. When Excel is
         ' chosen they must hold an OLE DB connection string and query.
-        Dim TmpXlConnection As New OleDbConnection(txtConnection.Text)
+        Dim TmpXlConnection As OleDbConnection = Nothing
         Dim TmpMXlCommand As New OleDbCommand
         Dim TmpMXlDataAdapter As OleDbDataAdapter
         Dim TmpXlDataTable As DataTable
         Dim TmpXLstatement As String
 
         Try
+            TmpXlConnection = New OleDbConnection(txtConnection.Text)
             TmpXLstatement = txtSQL.Text
             TmpMXlCommand.CommandText = TmpXLstatement
             TmpMXlCommand.Connection = TmpXlConnection
@@ -182,7 +184,7 @@ Public Class frmMain
             Return ex.Message & vbNewLine & ex.StackTrace
         Finally
             ' Ensure the database is properly closed
-            If TmpXlConnection.State <> ConnectionState.Closed Then
+            If TmpXlConnection IsNot Nothing AndAlso TmpXlConnection.State <> ConnectionState.Closed Then
                 TmpXlConnection.Close()
             End If
         End Try

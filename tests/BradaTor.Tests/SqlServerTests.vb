@@ -1,10 +1,10 @@
 ' Create XML from SQL Server, through frmMain and the SQL Server stand-in, on the README's sample
 ' readings (stubs/SqlServer/readings.sql).
 Public Class SqlServerTests
-    Private Shared Function CreateXml(statement As String) As String
+    Private Shared Function CreateXml(statement As String, Optional connection As String = SqlConnection) As String
         Using form As frmMain = ShownForm()
             form.rbSQLServer.Checked = True
-            form.txtConnection.Text = SqlConnection
+            form.txtConnection.Text = connection
             form.txtSQL.Text = statement
             form.btnCreateXML.PerformClick()
             Return form.txtXML.Text
@@ -28,6 +28,8 @@ Public Class SqlServerTests
     <Fact>
     Public Sub AFailingStatementOrRowShowsItsErrorInTheXmlBox()
         Assert.Contains("no such table: nosuchtable", CreateXml("SELECT * FROM nosuchtable"))
+        ' A connection string that cannot be read must not stop the program.
+        Assert.StartsWith("Format of the initialization string", CreateXml("SELECT 1", "not a connection string"))
         ' A reading without a value cannot become a kwhRegistry, and the whole load stops.
         Assert.StartsWith("Conversion from type 'DBNull' to type 'Decimal'", CreateXml("SELECT 'PV-9', 'PV', NULL, '2026-11-30 00:00:00'"))
     End Sub
