@@ -1,8 +1,9 @@
 ' Stand-in for the MIROLIX AR SOAP web service, which cannot be had here. A small SOAP 1.1 server
 ' on http://localhost:PORT/ that answers in the namespace of each request, so both the program's
-' client (002) and the library's WCF client (003) can talk to it. It accepts only the user name and
-' password given on its command line (cAuthentication header), keeps posted readings in memory and
-' computes every reply from what was sent.
+' client (src/BradaTor) and the library's WCF client (src/BradaTor.PTSAR_ServiceReference) can
+' talk to it. It accepts only the user name and password given on its command line
+' (cAuthentication header), keeps posted readings in memory and computes every reply from what was
+' sent.
 '   dotnet run --project stubs/MirolixService -- PORT USER PASSWORD
 Module Program
     Private Const SoapNs As String = "http://schemas.xmlsoap.org/soap/envelope/"

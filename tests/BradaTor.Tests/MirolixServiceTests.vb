@@ -1,5 +1,5 @@
-' Test Post and Post Data (frmMain, service client of 002) and the library 003's WCF client, both
-' against the MIROLIX service stand-in.
+' Test Post and Post Data (frmMain, the program's service client) and the WCF client of the library
+' BradaTor.PTSAR_ServiceReference, both against the MIROLIX service stand-in.
 Public Class MirolixServiceTests
     Private Shared Function Client() As Global.BradaTor.PTSAR_ServiceReference.MIROLIX_ARSoapClient
         ' A form leaves the WinForms synchronization context on this thread. Mono's WCF posts its
