@@ -24,7 +24,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
-        Me.tabFuntions = New System.Windows.Forms.TabControl()
+        Me.tabFunctions = New System.Windows.Forms.TabControl()
         Me.tabPgUpload = New System.Windows.Forms.TabPage()
         Me.btnCreateXML = New System.Windows.Forms.Button()
         Me.lblUploadFilePath = New System.Windows.Forms.Label()
@@ -44,7 +44,7 @@ Partial Class frmMain
         Me.lblPassword = New System.Windows.Forms.Label()
         Me.lblUserName = New System.Windows.Forms.Label()
         Me.tabPgAbout = New System.Windows.Forms.TabPage()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lblDisclaimer = New System.Windows.Forms.Label()
         Me.rtbDisclaimer = New System.Windows.Forms.RichTextBox()
         Me.picGalravioLogo = New System.Windows.Forms.PictureBox()
         Me.lblProgramVersion = New System.Windows.Forms.Label()
@@ -58,7 +58,7 @@ Partial Class frmMain
         Me.txtDefaultFilePath = New System.Windows.Forms.TextBox()
         Me.txtSQL = New System.Windows.Forms.TextBox()
         Me.txtConnection = New System.Windows.Forms.TextBox()
-        Me.tabFuntions.SuspendLayout()
+        Me.tabFunctions.SuspendLayout()
         Me.tabPgUpload.SuspendLayout()
         Me.tabPgSettings.SuspendLayout()
         Me.grpProductionReporterData.SuspendLayout()
@@ -67,16 +67,16 @@ Partial Class frmMain
         Me.gbDataSource.SuspendLayout()
         Me.SuspendLayout()
         '
-        'tabFuntions
+        'tabFunctions
         '
-        Me.tabFuntions.Controls.Add(Me.tabPgUpload)
-        Me.tabFuntions.Controls.Add(Me.tabPgSettings)
-        Me.tabFuntions.Controls.Add(Me.tabPgAbout)
-        Me.tabFuntions.Location = New System.Drawing.Point(12, 9)
-        Me.tabFuntions.Name = "tabFuntions"
-        Me.tabFuntions.SelectedIndex = 0
-        Me.tabFuntions.Size = New System.Drawing.Size(725, 638)
-        Me.tabFuntions.TabIndex = 5
+        Me.tabFunctions.Controls.Add(Me.tabPgUpload)
+        Me.tabFunctions.Controls.Add(Me.tabPgSettings)
+        Me.tabFunctions.Controls.Add(Me.tabPgAbout)
+        Me.tabFunctions.Location = New System.Drawing.Point(12, 9)
+        Me.tabFunctions.Name = "tabFunctions"
+        Me.tabFunctions.SelectedIndex = 0
+        Me.tabFunctions.Size = New System.Drawing.Size(725, 638)
+        Me.tabFunctions.TabIndex = 5
         '
         'tabPgUpload
         '
@@ -265,7 +265,7 @@ Partial Class frmMain
         'tabPgAbout
         '
         Me.tabPgAbout.BackColor = System.Drawing.Color.Gainsboro
-        Me.tabPgAbout.Controls.Add(Me.Label1)
+        Me.tabPgAbout.Controls.Add(Me.lblDisclaimer)
         Me.tabPgAbout.Controls.Add(Me.rtbDisclaimer)
         Me.tabPgAbout.Controls.Add(Me.picGalravioLogo)
         Me.tabPgAbout.Controls.Add(Me.lblProgramVersion)
@@ -276,14 +276,14 @@ Partial Class frmMain
         Me.tabPgAbout.TabIndex = 2
         Me.tabPgAbout.Text = "About"
         '
-        'Label1
+        'lblDisclaimer
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(22, 164)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(135, 13)
-        Me.Label1.TabIndex = 4
-        Me.Label1.Text = "Disclaimer / Public License"
+        Me.lblDisclaimer.AutoSize = True
+        Me.lblDisclaimer.Location = New System.Drawing.Point(22, 164)
+        Me.lblDisclaimer.Name = "lblDisclaimer"
+        Me.lblDisclaimer.Size = New System.Drawing.Size(135, 13)
+        Me.lblDisclaimer.TabIndex = 4
+        Me.lblDisclaimer.Text = "Disclaimer / Public License"
         '
         'rtbDisclaimer
         '
@@ -411,11 +411,11 @@ Partial Class frmMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(751, 659)
-        Me.Controls.Add(Me.tabFuntions)
+        Me.Controls.Add(Me.tabFunctions)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmMain"
         Me.Text = "MIROLIX AR Upload"
-        Me.tabFuntions.ResumeLayout(False)
+        Me.tabFunctions.ResumeLayout(False)
         Me.tabPgUpload.ResumeLayout(False)
         Me.tabPgUpload.PerformLayout()
         Me.tabPgSettings.ResumeLayout(False)
@@ -431,7 +431,7 @@ Partial Class frmMain
 
     End Sub
 
-    Friend WithEvents tabFuntions As TabControl
+    Friend WithEvents tabFunctions As TabControl
     Friend WithEvents tabPgUpload As TabPage
     Friend WithEvents btnTestPost As Button
     Friend WithEvents btnPostData As Button
@@ -461,7 +461,7 @@ Partial Class frmMain
     Friend WithEvents picGalravioLogo As PictureBox
     Friend WithEvents tipConnectionString As ToolTip
     Friend WithEvents rtbDisclaimer As RichTextBox
-    Friend WithEvents Label1 As Label
+    Friend WithEvents lblDisclaimer As Label
     Friend WithEvents gbDataSource As GroupBox
     Friend WithEvents rbExcel As RadioButton
     Friend WithEvents rbSQLServer As RadioButton

@@ -94,13 +94,13 @@ Public Class frmMain
     End Sub
 
     Private Sub btnFindFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFindFile.Click
-        Dim OpenFileDiaoBox As New OpenFileDialog()
-        With OpenFileDiaoBox
+        Dim OpenFileDialogBox As New OpenFileDialog()
+        With OpenFileDialogBox
             .Title = "Select an AR input file"
             .InitialDirectory = CStr(IIf(IsNothing(txtDefaultFilePath.Text), "C:\", txtDefaultFilePath.Text))
             .Filter = "Text Files|*.xml"
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                txtUploadFilePath.Text = .FileName.ToString
+                txtUploadFilePath.Text = .FileName
                 Dim sr As New System.IO.StreamReader(.FileName)
                 txtXML.Text = sr.ReadToEnd()
                 sr.Close()
@@ -120,7 +120,7 @@ Public Class frmMain
         ' Repaints the cleared box before the load blocks the UI thread.
         Refresh()
         If rbSQLServer.Checked Then
-            Return LoadDataFromSQl()
+            Return LoadDataFromSQL()
         Else
             ' Any state other than SQL Server checked takes the Excel path.
             Return LoadDataFromXL()
@@ -132,24 +132,21 @@ Public Class frmMain
     ''' On failure the message and stack trace are returned in place of the XML, so the caller
     ''' always gets a string.
     ''' </summary>
-    Public Function LoadDataFromSQl() As String
+    Public Function LoadDataFromSQL() As String
         Dim TmpSQLConnection As SqlConnection = Nothing
         Dim TmpSQLCommand As New SqlCommand
         Dim TmpSQLDataAdapter As SqlDataAdapter
         Dim TmpSQLDataTable As DataTable
-        Dim TmpSQLstatement As String
         Try
             TmpSQLConnection = New SqlConnection(txtConnection.Text)
-            TmpSQLstatement = txtSQL.Text
-            TmpSQLCommand.CommandText = TmpSQLstatement
+            TmpSQLCommand.CommandText = txtSQL.Text
             TmpSQLCommand.Connection = TmpSQLConnection
             TmpSQLDataAdapter = New SqlDataAdapter(TmpSQLCommand)
             TmpSQLDataTable = New DataTable
 
             TmpSQLConnection.Open()
             TmpSQLDataAdapter.Fill(TmpSQLDataTable)
-            Dim tmpDs As ARData = FilledDataset(TmpSQLDataTable)
-            Return tmpDs.GetXml
+            Return FilledDataset(TmpSQLDataTable).GetXml
         Catch ex As Exception
             Return ex.Message & vbNewLine & ex.StackTrace
         Finally
@@ -164,22 +161,19 @@ Public Class frmMain
         ' This uses the same connection text and statement boxes as the SQL path. When Excel is
         ' chosen they must hold an OLE DB connection string and query.
         Dim TmpXlConnection As OleDbConnection = Nothing
-        Dim TmpMXlCommand As New OleDbCommand
-        Dim TmpMXlDataAdapter As OleDbDataAdapter
+        Dim TmpXlCommand As New OleDbCommand
+        Dim TmpXlDataAdapter As OleDbDataAdapter
         Dim TmpXlDataTable As DataTable
-        Dim TmpXLstatement As String
 
         Try
             TmpXlConnection = New OleDbConnection(txtConnection.Text)
-            TmpXLstatement = txtSQL.Text
-            TmpMXlCommand.CommandText = TmpXLstatement
-            TmpMXlCommand.Connection = TmpXlConnection
-            TmpMXlDataAdapter = New OleDbDataAdapter(TmpMXlCommand)
+            TmpXlCommand.CommandText = txtSQL.Text
+            TmpXlCommand.Connection = TmpXlConnection
+            TmpXlDataAdapter = New OleDbDataAdapter(TmpXlCommand)
             TmpXlDataTable = New DataTable
             TmpXlConnection.Open()
-            TmpMXlDataAdapter.Fill(TmpXlDataTable)
-            Dim tmpDs As ARData = FilledDataset(TmpXlDataTable)
-            Return tmpDs.GetXml
+            TmpXlDataAdapter.Fill(TmpXlDataTable)
+            Return FilledDataset(TmpXlDataTable).GetXml
         Catch ex As Exception
             Return ex.Message & vbNewLine & ex.StackTrace
         Finally
@@ -213,8 +207,8 @@ Public Class frmMain
 
             TempPTSSYSTable = TempDataset.mirolixSystem
             TempPTSSYSRow = TempPTSSYSTable.NewptsSystemRow
-            TempPTSSYSRow.sysID = CType(TempRow.Item(CInt(TableColumns.SystemID)), String)
-            TempPTSSYSRow.sysType = CType(TempRow.Item(CInt(TableColumns.SystemType)), String)
+            TempPTSSYSRow.sysID = CType(TempRow.Item(TableColumns.SystemID), String)
+            TempPTSSYSRow.sysType = CType(TempRow.Item(TableColumns.SystemType), String)
 
             TempPTSSYSTable.Rows.Add(TempPTSSYSRow)
 
@@ -241,8 +235,8 @@ Public Class frmMain
             With TempChildRow
                 ' A DBNull or a non-convertible value throws InvalidCastException here. The caller
                 ' catches it and aborts the whole load.
-                .kwhRegistry = CType(TempRow.Item(CInt(TableColumns.kwhRegistry)), Decimal)
-                .regDateTime = CType(TempRow.Item(CInt(TableColumns.regDateTime)), Date)
+                .kwhRegistry = CType(TempRow.Item(TableColumns.kwhRegistry), Decimal)
+                .regDateTime = CType(TempRow.Item(TableColumns.regDateTime), Date)
 
             End With
             ' Add foreign key field from parent table row.

@@ -1,10 +1,10 @@
-' The program's jobs, each through frmMain as the program builds it.
+' Start, Find File, Set Path and Save, each through frmMain as the program builds it.
 Public Class ProgramTests
     <Fact>
     Public Sub StartShowsTabsVersionLogoDisclaimerAndIcon()
         Using form As frmMain = ShownForm()
             Assert.Equal("MIROLIX AR Upload", form.Text)
-            Assert.Equal({"Upload", "Settings", "About"}, form.tabFuntions.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToArray())
+            Assert.Equal({"Upload", "Settings", "About"}, form.tabFunctions.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToArray())
             Dim version As String = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyInformationalVersionAttribute)(GetType(frmMain).Assembly).InformationalVersion
             Assert.Equal(version, form.txtProgramVersion.Text)
             Assert.NotNull(form.picGalravioLogo.Image)
@@ -39,7 +39,7 @@ Public Class ProgramTests
         Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), IO.Path.GetRandomFileName())).FullName
         Dim inner As String = IO.Directory.CreateDirectory(IO.Path.Combine(folder, "inner")).FullName
         Using form As frmMain = ShownForm()
-            form.tabFuntions.SelectedTab = form.tabPgSettings
+            form.tabFunctions.SelectedTab = form.tabPgSettings
             form.txtDefaultFilePath.Text = inner
             ' The dialog opens on inner; choosing its parent must land in the box.
             AnswerNextDialog(form,
@@ -58,7 +58,7 @@ Public Class ProgramTests
     Public Sub SaveWritesTheSettingsTabToTheUserSettings()
         Dim stamp As String = Guid.NewGuid().ToString("N")
         Using form As frmMain = ShownForm()
-            form.tabFuntions.SelectedTab = form.tabPgSettings
+            form.tabFunctions.SelectedTab = form.tabPgSettings
             form.rbExcel.Checked = True
             form.txtConnection.Text = "connection " & stamp
             form.txtSQL.Text = "SELECT " & stamp
